@@ -10,6 +10,8 @@ Public MustInherit Class Driver
     Protected Shared ReadOnly Seen As New List(Of String)
     ''' <summary>What to do with the next modal boxes; a box with no action left gets its OK pressed.</summary>
     Protected Shared ReadOnly Actions As New Queue(Of Action(Of Form))
+    ''' <summary>The boxes open and answered already; an action that opens a box in its box posts that step with BeginInvoke.</summary>
+    Private Shared ReadOnly Handled As New HashSet(Of Form)
     Private Shared WithEvents Poll As New Timer With {.Interval = 100}
 
     Protected Folder As String
@@ -19,8 +21,11 @@ Public MustInherit Class Driver
         Folder = Path.Combine(Path.GetTempPath(), "mc-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Folder)
         Environment.CurrentDirectory = Folder
+        ' Mono's file dialogs open on the Desktop folder, which a desktop user has.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop, Environment.SpecialFolderOption.DoNotVerify))
         Seen.Clear()
         Actions.Clear()
+        Handled.Clear()
         Poll.Start()
     End Sub
 
@@ -31,12 +36,16 @@ Public MustInherit Class Driver
             f.Close()
         Next
         Application.DoEvents()
+        Environment.CurrentDirectory = Path.GetTempPath()
+        Directory.Delete(Folder, True)
     End Sub
 
     Private Shared Sub Poll_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Poll.Tick
-        Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+        Dim box As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not Handled.Contains(f))
         If box Is Nothing Then Return
         Poll.Stop()
+        Handled.Add(box)
+        AddHandler box.FormClosed, Sub() Handled.Remove(box)
         Dim message = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Seen.Add(If(message Is Nothing, box.Text, CStr(message.GetValue(box))))
         If Actions.Count > 0 Then
@@ -60,6 +69,14 @@ Public MustInherit Class Driver
         Return Sub(box)
                    box.Controls.OfType(Of TextBox).First().Text = text
                    Press(box, "OK")
+               End Sub
+    End Function
+
+    ''' <summary>Picks a file in Mono's open or save dialog: types its name, then presses Open or Save.</summary>
+    Protected Shared Function PickFile(ByVal name As String) As Action(Of Form)
+        Return Sub(box)
+                   box.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = name
+                   Press(box, If(box.Text = "Save As", "Save", "Open"))
                End Sub
     End Function
 

@@ -21,4 +21,14 @@ Public Class StartTests
         Assert.AreEqual({False, False, False, False, False, False}, disabled)
     End Sub
 
+    <Test>
+    Public Sub HelpAsksBeforeHandingOnTheManual()
+        Dim form = Open()
+        Actions.Enqueue(Sub(box) Press(box, "Cancel"))
+
+        form.HelpToolStripMenuItem.PerformClick()
+
+        Assert.AreEqual("Your browser will be launched and you will be taken to the online manual", Seen.Last())
+    End Sub
+
 End Class
