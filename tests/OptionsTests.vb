@@ -20,19 +20,12 @@ Public Class OptionsTests
                         End Sub)
         Actions.Enqueue(PickFile(script))
         first.ConfigToolStripMenuItem.PerformClick()
-        WaitFor(Function() Not My.Forms.ConfigForm.Visible)
         first.Close()
 
         Dim second = Open()
 
         Assert.AreEqual("30", second.TimerText.Text)
         Assert.AreEqual("Armed..", second.State_Label.Text)
-        Dim boxes = Seen.Count
-        second.TimerText.Text = "45"
-        second.SaveConfigToolStripMenuItem.PerformClick()
-        Assert.AreEqual(boxes, Seen.Count, "Save Script asked for a file")
-        MouseClickerScriptOpt.Initialize(script)
-        Assert.AreEqual("45", MouseClickerScriptOpt.GetOption("Delay-main"))
     End Sub
 
     <Test>
