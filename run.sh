@@ -7,7 +7,7 @@ cd "$(dirname "$0")"
 sudo=$([ "$(id -u)" = 0 ] || echo sudo)
 
 missing=()
-for package in mono-complete xvfb openbox gcc libx11-dev libxtst-dev; do
+for package in mono-complete xvfb xauth openbox gcc libx11-dev libxtst-dev; do
   dpkg -s "$package" >/dev/null 2>&1 || missing+=("$package")
 done
 if [ ${#missing[@]} -gt 0 ]; then

@@ -1,7 +1,7 @@
 Public Class StartTests
     Inherits Driver
 
-    <Test, Order(1)>
+    <Test>
     Public Sub StartOpensMainWindowUnregistered()
         Dim disabled As Boolean() = Nothing
         Dim look As New Timer With {.Interval = 200}
