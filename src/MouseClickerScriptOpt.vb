@@ -58,7 +58,7 @@ Public Class MouseClickerScriptOpt
     End Function
 
     ''' <summary>
-    ''' Returned as an Integer like ConfigOpt's: True is -1, anything else that is not "True" is 0.
+    ''' Returned as an Integer like ConfigOpt's: True is -1; False, missing or not a Boolean is 0.
     ''' </summary>
     Public Shared Function GetOptionBoolean(ByVal OptionName As String) As Integer
         Dim Value As Boolean = False
