@@ -75,11 +75,13 @@ Public Class ConfigForm
                 baseRegistryKey = Microsoft.Win32.Registry.LocalMachine
                 registryKey = baseRegistryKey.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
                 registryKey.SetValue(AppName, AppPath, Microsoft.Win32.RegistryValueKind.String)
+                registryKey.Close()
                 Return True
             Else
                 baseRegistryKey = Microsoft.Win32.Registry.CurrentUser
                 registryKey = baseRegistryKey.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
                 registryKey.SetValue(AppName, AppPath, Microsoft.Win32.RegistryValueKind.String)
+                registryKey.Close()
                 Return True
             End If
         Catch ex As Exception
@@ -102,11 +104,13 @@ Public Class ConfigForm
                 baseRegistryKey = Microsoft.Win32.Registry.LocalMachine
                 registryKey = baseRegistryKey.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
                 registryKey.DeleteValue(AppName, False)
+                registryKey.Close()
                 Return True
             Else
                 baseRegistryKey = Microsoft.Win32.Registry.CurrentUser
                 registryKey = baseRegistryKey.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
                 registryKey.DeleteValue(AppName, False)
+                registryKey.Close()
                 Return True
             End If
         Catch ex As Exception
@@ -124,16 +128,17 @@ Public Class ConfigForm
         Dim TestKey As Microsoft.Win32.RegistryKey
 
         TestKey = Microsoft.Win32.Registry.LocalMachine
-        AppKey = TestKey.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
+        ' Read rights are enough here, and a user without administrator rights has no others.
+        AppKey = TestKey.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
         If CheckBoxStartWindows.Checked = True Then
             If AppKey.GetValue("Mouse-Clicker") = Nothing Then
-                ' The path is built from the current directory, e.g. C:\Tools gives
-                ' C:\Tools\Mouse-Clicker.exe.
-                StartUpInstall("Mouse-Clicker", My.Computer.FileSystem.CurrentDirectory & "\Mouse-Clicker.exe", True)
+                ' The path is the program's own executable, whatever the current directory is.
+                StartUpInstall("Mouse-Clicker", Reflection.Assembly.GetExecutingAssembly().Location, True)
             End If
         Else
             StartUpUnInstall("Mouse-Clicker", True)
         End If
+        AppKey.Close()
     End Sub
 
 End Class

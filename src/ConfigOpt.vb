@@ -83,9 +83,11 @@ Public Class ConfigOpt
             Try
                 Value = Integer.Parse(CType(dvwConfigValues(0)("OptionValue"), String))
             Catch exCast As InvalidCastException
-                ' Missing, null or non-numeric values all read as 0.
+                ' Missing, null, non-numeric or out-of-range values all read as 0.
                 Value = 0
             Catch exFormat As FormatException
+                Value = 0
+            Catch exOverflow As OverflowException
                 Value = 0
             End Try
         Else

@@ -75,7 +75,7 @@ Public Class OptionsTests
 
         form.ConfigToolStripMenuItem.PerformClick()
 
-        Assert.AreEqual(Folder & "\Mouse-Clicker.exe", added)
+        Assert.AreEqual(Path.Combine(TestContext.CurrentContext.TestDirectory, "Mouse-Clicker.exe"), added)
         Assert.IsNull(left)
     End Sub
 
