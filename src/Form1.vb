@@ -62,7 +62,7 @@ Public Class Form1
         CoordBoxBT1.Enabled = False
     End Sub
 
-    Private Sub BuyTarget1Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuyTargetButton1.Click
+    Private Sub BuyTargetButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuyTargetButton1.Click
         CoordBoxBT1.Enabled = True
         CoordBoxBT1.Focus()
         Buy1Status.BackColor = Color.Orange
@@ -392,19 +392,19 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
         Buy4Status.BackColor = Color.Orange
     End Sub
 
-    Private Sub Buy1Status_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Buy1Status.DoubleClick
+    Private Sub Buy1Status_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Buy1Status.DoubleClick
         m_Mouse.MoveTo(m_BT1_coords.X, m_BT1_coords.Y, True)
     End Sub
 
-    Private Sub Buy2Status_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Buy2Status.DoubleClick
+    Private Sub Buy2Status_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Buy2Status.DoubleClick
         m_Mouse.MoveTo(m_BT2_coords.X, m_BT2_coords.Y, True)
     End Sub
 
-    Private Sub Buy3Status_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Buy3Status.DoubleClick
+    Private Sub Buy3Status_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Buy3Status.DoubleClick
         m_Mouse.MoveTo(m_BT3_coords.X, m_BT3_coords.Y, True)
     End Sub
 
-    Private Sub Buy4Status_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Buy4Status.DoubleClick
+    Private Sub Buy4Status_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Buy4Status.DoubleClick
         m_Mouse.MoveTo(m_BT4_coords.X, m_BT4_coords.Y, True)
     End Sub
 
