@@ -27,15 +27,7 @@ Public Class Form1
 
 
     Private Sub GetCoords(ByRef coords As Point)
-        Dim x As Integer = 0
-        Dim y As Integer = 0
-
-        Dim m_Point As Point
-
-        m_Point = System.Windows.Forms.Cursor.Position
-        coords = m_Point
-        x = m_Point.X
-        y = m_Point.Y
+        coords = System.Windows.Forms.Cursor.Position
     End Sub
 
     Public Function isRegistered()
@@ -54,9 +46,7 @@ Public Class Form1
 
 
     Private Sub BT1_CoordBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CoordBoxBT1.TextChanged
-        Dim coords As New Point()
-        Call GetCoords(coords)
-        m_BT1_coords = coords
+        Call GetCoords(m_BT1_coords)
         Buy1Status.BackColor = Color.Red
         CoordBoxBT1.Clear()
         CoordBoxBT1.Enabled = False
@@ -313,8 +303,7 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
             Buy2Status.BackColor = Color.LimeGreen
             CbDBL2.Enabled = False
             CBKb2.Enabled = False
-            Dim p_temp As Point
-            m_BT2_coords = p_temp
+            m_BT2_coords = Point.Empty
             kb_BT2_txt = Nothing
         End If
     End Sub
@@ -329,8 +318,7 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
             Buy1Status.BackColor = Color.LimeGreen
             CbDBL1.Enabled = False
             CBKb1.Enabled = False
-            Dim p_temp As Point
-            m_BT1_coords = p_temp
+            m_BT1_coords = Point.Empty
             kb_BT1_txt = Nothing
         End If
     End Sub
@@ -344,8 +332,7 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
             CbDBL3.Enabled = False
             CBKb3.Enabled = False
             Buy3Status.BackColor = Color.LimeGreen
-            Dim p_temp As Point
-            m_BT3_coords = p_temp
+            m_BT3_coords = Point.Empty
             kb_BT3_txt = Nothing
         End If
     End Sub
@@ -360,8 +347,7 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
             CbDBL4.Enabled = False
             CBKb4.Enabled = False
             Buy4Status.BackColor = Color.LimeGreen
-            Dim p_temp As Point
-            m_BT4_coords = p_temp
+            m_BT4_coords = Point.Empty
             kb_BT4_txt = Nothing
         End If
     End Sub
@@ -418,15 +404,10 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
 
     Private Sub CBKb1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CBKb1.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            Dim answer As String
-            answer = InputBox("Text Input - Click 1." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys", "", kb_BT1_txt)
-            kb_BT1_txt = answer
+            kb_BT1_txt = InputBox("Text Input - Click 1." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys", "", kb_BT1_txt)
         ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
             If CBKb1.Checked = False Then
-                Dim answer As String
-                answer = InputBox("Text Input - Click 1." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys")
-
-                kb_BT1_txt = answer
+                kb_BT1_txt = InputBox("Text Input - Click 1." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys")
                 If kb_BT1_txt <> "" Then
                     CBKb1.Checked = True
                 End If
@@ -440,15 +421,10 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
 
     Private Sub CBKb2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CBKb2.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            Dim answer As String
-            answer = InputBox("Text Input - Click 2." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys", "", kb_BT2_txt)
-            kb_BT2_txt = answer
+            kb_BT2_txt = InputBox("Text Input - Click 2." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys", "", kb_BT2_txt)
         ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
             If CBKb2.Checked = False Then
-                Dim answer As String
-                answer = InputBox("Text Input - Click 2." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys")
-
-                kb_BT2_txt = answer
+                kb_BT2_txt = InputBox("Text Input - Click 2." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys")
                 If kb_BT2_txt <> "" Then
                     CBKb2.Checked = True
                 End If
@@ -462,15 +438,10 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
 
     Private Sub CBKb3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CBKb3.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            Dim answer As String
-            answer = InputBox("Text Input - Click 3." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys", "", kb_BT3_txt)
-            kb_BT3_txt = answer
+            kb_BT3_txt = InputBox("Text Input - Click 3." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys", "", kb_BT3_txt)
         ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
             If CBKb3.Checked = False Then
-                Dim answer As String
-                answer = InputBox("Text Input - Click 3." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys")
-
-                kb_BT3_txt = answer
+                kb_BT3_txt = InputBox("Text Input - Click 3." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys")
                 If kb_BT3_txt <> "" Then
                     CBKb3.Checked = True
                 End If
@@ -484,15 +455,10 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
 
     Private Sub CBKb4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CBKb4.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            Dim answer As String
-            answer = InputBox("Text Input - Click 4." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys", "", kb_BT4_txt)
-            kb_BT4_txt = answer
+            kb_BT4_txt = InputBox("Text Input - Click 4." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys", "", kb_BT4_txt)
         ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
             If CBKb4.Checked = False Then
-                Dim answer As String
-                answer = InputBox("Text Input - Click 4." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys")
-
-                kb_BT4_txt = answer
+                kb_BT4_txt = InputBox("Text Input - Click 4." & vbCrLf & vbCrLf & "This text will be entered after the click is performed" & "Please see online manual for codes to enter special characters/keys")
                 If kb_BT4_txt <> "" Then
                     CBKb4.Checked = True
                 End If
@@ -514,7 +480,6 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
     End Sub
 
     Public Sub LoadMouseClickerScript(ByVal fn As String)
-        Dim temp_pt As Point
         MouseClickerScriptOpt.Initialize(fn)
         TimerText.Text = MouseClickerScriptOpt.GetOption("Delay-main")
         TimeComboBox1.SelectedItem = (MouseClickerScriptOpt.GetOption("TimeComboBox1"))
@@ -522,9 +487,7 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
         RepeatTimes.Value = CDec(MouseClickerScriptOpt.GetOption("RepeatTimes"))
         '''''''CLICK 1'''''
         Click1Enabled.Checked = CBool(MouseClickerScriptOpt.GetOptionBoolean("Click1Enabled"))
-        temp_pt.X = CInt(MouseClickerScriptOpt.GetOptionInt("m_BT1_coords_X"))
-        temp_pt.Y = CInt(MouseClickerScriptOpt.GetOptionInt("m_BT1_coords_Y"))
-        m_BT1_coords = temp_pt
+        m_BT1_coords = New Point(MouseClickerScriptOpt.GetOptionInt("m_BT1_coords_X"), MouseClickerScriptOpt.GetOptionInt("m_BT1_coords_Y"))
         If m_BT1_coords.X > 0 Or m_BT1_coords.Y > 0 Then
             Buy1Status.BackColor = Color.Red
         End If
@@ -536,9 +499,7 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
         End If
         '''''''''Click 2''''''''
         Click2Enabled.Checked = CBool(MouseClickerScriptOpt.GetOptionBoolean("Click2Enabled"))
-        temp_pt.X = CInt(MouseClickerScriptOpt.GetOptionInt("m_BT2_coords_X"))
-        temp_pt.Y = CInt(MouseClickerScriptOpt.GetOptionInt("m_BT2_coords_Y"))
-        m_BT2_coords = temp_pt
+        m_BT2_coords = New Point(MouseClickerScriptOpt.GetOptionInt("m_BT2_coords_X"), MouseClickerScriptOpt.GetOptionInt("m_BT2_coords_Y"))
         If m_BT2_coords.X > 0 Or m_BT2_coords.Y > 0 Then
             Buy2Status.BackColor = Color.Red
         End If
@@ -553,9 +514,7 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
         If CBool(isRegistered()) = True Then
             '''''''''''CLick3'''''''''
             Click3Enabled.Checked = CBool(MouseClickerScriptOpt.GetOptionBoolean("Click3Enabled"))
-            temp_pt.X = CInt(MouseClickerScriptOpt.GetOptionInt("m_BT3_coords_X"))
-            temp_pt.Y = CInt(MouseClickerScriptOpt.GetOptionInt("m_BT3_coords_Y"))
-            m_BT3_coords = temp_pt
+            m_BT3_coords = New Point(MouseClickerScriptOpt.GetOptionInt("m_BT3_coords_X"), MouseClickerScriptOpt.GetOptionInt("m_BT3_coords_Y"))
             If m_BT3_coords.X > 0 Or m_BT3_coords.Y > 0 Then
                 Buy3Status.BackColor = Color.Red
             End If
@@ -568,9 +527,7 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
             End If
             '''''''Click 4'''''''''''
             Click4Enabled.Checked = CBool(MouseClickerScriptOpt.GetOptionBoolean("Click4Enabled"))
-            temp_pt.X = CInt(MouseClickerScriptOpt.GetOptionInt("m_BT4_coords_X"))
-            temp_pt.Y = CInt(MouseClickerScriptOpt.GetOptionInt("m_BT4_coords_Y"))
-            m_BT4_coords = temp_pt
+            m_BT4_coords = New Point(MouseClickerScriptOpt.GetOptionInt("m_BT4_coords_X"), MouseClickerScriptOpt.GetOptionInt("m_BT4_coords_Y"))
             If m_BT4_coords.X > 0 Or m_BT4_coords.Y > 0 Then
                 Buy4Status.BackColor = Color.Red
             End If
