@@ -141,7 +141,7 @@ Public Class Form1
                 m_Mouse.MoveTo(m_BT1_coords.X, m_BT1_coords.Y, True)
                 If CbDBL1.Checked = True Then
                     m_Mouse.Click()
-                    System.Threading.Thread.Sleep(20)
+                    System.Threading.Thread.Sleep(ClickDelay)
                 End If
                 m_Mouse.Click()
 
@@ -164,7 +164,7 @@ Public Class Form1
                 m_Mouse.MoveTo(m_BT2_coords.X, m_BT2_coords.Y, True)
                 If CbDBL2.Checked = True Then
                     m_Mouse.Click()
-                    System.Threading.Thread.Sleep(20)
+                    System.Threading.Thread.Sleep(ClickDelay)
                 End If
                 m_Mouse.Click()
                 If CBKb2.Checked = True Then
@@ -185,7 +185,7 @@ Public Class Form1
                 m_Mouse.MoveTo(m_BT3_coords.X, m_BT3_coords.Y, True)
                 If CbDBL3.Checked = True Then
                     m_Mouse.Click()
-                    System.Threading.Thread.Sleep(20)
+                    System.Threading.Thread.Sleep(ClickDelay)
                 End If
                 m_Mouse.Click()
                 If CBKb3.Checked = True Then
@@ -205,7 +205,7 @@ Public Class Form1
                 m_Mouse.MoveTo(m_BT4_coords.X, m_BT4_coords.Y, True)
                 If CbDBL4.Checked = True Then
                     m_Mouse.Click()
-                    System.Threading.Thread.Sleep(20)
+                    System.Threading.Thread.Sleep(ClickDelay)
                 End If
                 m_Mouse.Click()
                 If CBKb4.Checked = True Then
