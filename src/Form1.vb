@@ -482,28 +482,28 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
     Public Sub LoadMouseClickerScript(ByVal fn As String)
         MouseClickerScriptOpt.Initialize(fn)
         TimerText.Text = MouseClickerScriptOpt.GetOption("Delay-main")
-        TimeComboBox1.SelectedItem = (MouseClickerScriptOpt.GetOption("TimeComboBox1"))
+        TimeComboBox1.SelectedItem = MouseClickerScriptOpt.GetOption("TimeComboBox1")
         Repeat_CheckBox.Checked = Boolean.Parse(MouseClickerScriptOpt.GetOption("Repeat_CheckBox"))
         RepeatTimes.Value = CDec(MouseClickerScriptOpt.GetOption("RepeatTimes"))
         '''''''CLICK 1'''''
-        Click1Enabled.Checked = CBool(MouseClickerScriptOpt.GetOptionBoolean("Click1Enabled"))
+        Click1Enabled.Checked = MouseClickerScriptOpt.GetOptionBoolean("Click1Enabled")
         m_BT1_coords = New Point(MouseClickerScriptOpt.GetOptionInt("m_BT1_coords_X"), MouseClickerScriptOpt.GetOptionInt("m_BT1_coords_Y"))
         If m_BT1_coords.X > 0 Or m_BT1_coords.Y > 0 Then
             Buy1Status.BackColor = Color.Red
         End If
-        CbDBL1.Checked = CBool(MouseClickerScriptOpt.GetOptionBoolean("CbDBL1"))
+        CbDBL1.Checked = MouseClickerScriptOpt.GetOptionBoolean("CbDBL1")
         If MouseClickerScriptOpt.GetOption("kb_BT1_txt") <> "" Then
             kb_BT1_txt = MouseClickerScriptOpt.GetOption("kb_BT1_txt")
             CBKb1.Checked = True
         Else : CBKb1.Checked = False
         End If
         '''''''''Click 2''''''''
-        Click2Enabled.Checked = CBool(MouseClickerScriptOpt.GetOptionBoolean("Click2Enabled"))
+        Click2Enabled.Checked = MouseClickerScriptOpt.GetOptionBoolean("Click2Enabled")
         m_BT2_coords = New Point(MouseClickerScriptOpt.GetOptionInt("m_BT2_coords_X"), MouseClickerScriptOpt.GetOptionInt("m_BT2_coords_Y"))
         If m_BT2_coords.X > 0 Or m_BT2_coords.Y > 0 Then
             Buy2Status.BackColor = Color.Red
         End If
-        CbDBL2.Checked = CBool(MouseClickerScriptOpt.GetOptionBoolean("CbDBL2"))
+        CbDBL2.Checked = MouseClickerScriptOpt.GetOptionBoolean("CbDBL2")
         DelayBox2.Text = MouseClickerScriptOpt.GetOption("DelayBox2")
         If MouseClickerScriptOpt.GetOption("kb_BT2_txt") <> "" Then
             kb_BT2_txt = MouseClickerScriptOpt.GetOption("kb_BT2_txt")
@@ -513,12 +513,12 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
 
         If CBool(isRegistered()) = True Then
             '''''''''''CLick3'''''''''
-            Click3Enabled.Checked = CBool(MouseClickerScriptOpt.GetOptionBoolean("Click3Enabled"))
+            Click3Enabled.Checked = MouseClickerScriptOpt.GetOptionBoolean("Click3Enabled")
             m_BT3_coords = New Point(MouseClickerScriptOpt.GetOptionInt("m_BT3_coords_X"), MouseClickerScriptOpt.GetOptionInt("m_BT3_coords_Y"))
             If m_BT3_coords.X > 0 Or m_BT3_coords.Y > 0 Then
                 Buy3Status.BackColor = Color.Red
             End If
-            CbDBL3.Checked = CBool(MouseClickerScriptOpt.GetOptionBoolean("CbDBL3"))
+            CbDBL3.Checked = MouseClickerScriptOpt.GetOptionBoolean("CbDBL3")
             DelayBox3.Text = MouseClickerScriptOpt.GetOption("DelayBox3")
             If MouseClickerScriptOpt.GetOption("kb_BT3_txt") <> "" Then
                 kb_BT3_txt = MouseClickerScriptOpt.GetOption("kb_BT3_txt")
@@ -526,12 +526,12 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
             Else : CBKb3.Checked = False
             End If
             '''''''Click 4'''''''''''
-            Click4Enabled.Checked = CBool(MouseClickerScriptOpt.GetOptionBoolean("Click4Enabled"))
+            Click4Enabled.Checked = MouseClickerScriptOpt.GetOptionBoolean("Click4Enabled")
             m_BT4_coords = New Point(MouseClickerScriptOpt.GetOptionInt("m_BT4_coords_X"), MouseClickerScriptOpt.GetOptionInt("m_BT4_coords_Y"))
             If m_BT4_coords.X > 0 Or m_BT4_coords.Y > 0 Then
                 Buy4Status.BackColor = Color.Red
             End If
-            CbDBL4.Checked = CBool(MouseClickerScriptOpt.GetOptionBoolean("CbDBL4"))
+            CbDBL4.Checked = MouseClickerScriptOpt.GetOptionBoolean("CbDBL4")
             DelayBox4.Text = MouseClickerScriptOpt.GetOption("DelayBox4")
             If MouseClickerScriptOpt.GetOption("kb_BT4_txt") <> "" Then
                 kb_BT4_txt = MouseClickerScriptOpt.GetOption("kb_BT4_txt")
